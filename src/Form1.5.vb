@@ -19,8 +19,10 @@ Partial Public Class Form1
             PP1.Text = File.ReadAllLines(CurDir() & "/Productos/Producto1.txt")(2)
 
         Catch ex As Exception
+        Finally
             ' With no file, the slot is hidden and its quantity is forced to 0, so a hidden slot
-            ' never keeps a count from an earlier load.
+            ' never keeps a count from an earlier load. With a file, read or not, the slot is
+            ' shown, so a product saved in Form2 appears when the products are loaded again.
             If My.Computer.FileSystem.FileExists(CurDir() & "/Productos/Producto1.txt") = False Then
                 CP1.Enabled = False
                 Producto1.Text = ""
@@ -40,6 +42,7 @@ Partial Public Class Form1
             PP2.Text = File.ReadAllLines(CurDir() & "/Productos/Producto2.txt")(2)
 
         Catch ex As Exception
+        Finally
             If My.Computer.FileSystem.FileExists(CurDir() & "/Productos/Producto2.txt") = False Then
                 CP2.Enabled = False
                 Producto2.Text = ""
@@ -59,6 +62,7 @@ Partial Public Class Form1
             PP3.Text = File.ReadAllLines(CurDir() & "/Productos/Producto3.txt")(2)
 
         Catch ex As Exception
+        Finally
             If My.Computer.FileSystem.FileExists(CurDir() & "/Productos/Producto3.txt") = False Then
                 CP3.Enabled = False
                 Producto3.Text = ""
@@ -77,6 +81,7 @@ Partial Public Class Form1
             Producto4.Text = File.ReadAllLines(CurDir() & "/Productos/Producto4.txt")(0)
             PP4.Text = File.ReadAllLines(CurDir() & "/Productos/Producto4.txt")(2)
         Catch ex As Exception
+        Finally
             If My.Computer.FileSystem.FileExists(CurDir() & "/Productos/Producto4.txt") = False Then
                 CP4.Enabled = False
                 Producto4.Text = ""
@@ -95,6 +100,7 @@ Partial Public Class Form1
             Producto5.Text = File.ReadAllLines(CurDir() & "/Productos/Producto5.txt")(0)
             PP5.Text = File.ReadAllLines(CurDir() & "/Productos/Producto5.txt")(2)
         Catch ex As Exception
+        Finally
             If My.Computer.FileSystem.FileExists(CurDir() & "/Productos/Producto5.txt") = False Then
                 CP5.Enabled = False
                 Producto5.Text = ""
@@ -113,6 +119,7 @@ Partial Public Class Form1
             Producto6.Text = File.ReadAllLines(CurDir() & "/Productos/Producto6.txt")(0)
             PP6.Text = File.ReadAllLines(CurDir() & "/Productos/Producto6.txt")(2)
         Catch ex As Exception
+        Finally
             If My.Computer.FileSystem.FileExists(CurDir() & "/Productos/Producto6.txt") = False Then
                 CP6.Enabled = False
                 Producto6.Text = ""
@@ -131,6 +138,7 @@ Partial Public Class Form1
             Producto7.Text = File.ReadAllLines(CurDir() & "/Productos/Producto7.txt")(0)
             PP7.Text = File.ReadAllLines(CurDir() & "/Productos/Producto7.txt")(2)
         Catch ex As Exception
+        Finally
             If My.Computer.FileSystem.FileExists(CurDir() & "/Productos/Producto7.txt") = False Then
                 CP7.Enabled = False
                 Producto7.Text = ""
@@ -149,6 +157,7 @@ Partial Public Class Form1
             Producto8.Text = File.ReadAllLines(CurDir() & "/Productos/Producto8.txt")(0)
             PP8.Text = File.ReadAllLines(CurDir() & "/Productos/Producto8.txt")(2)
         Catch ex As Exception
+        Finally
             If My.Computer.FileSystem.FileExists(CurDir() & "/Productos/Producto8.txt") = False Then
                 CP8.Enabled = False
                 Producto8.Text = ""
@@ -167,6 +176,7 @@ Partial Public Class Form1
             Producto9.Text = File.ReadAllLines(CurDir() & "/Productos/Producto9.txt")(0)
             PP9.Text = File.ReadAllLines(CurDir() & "/Productos/Producto9.txt")(2)
         Catch ex As Exception
+        Finally
             If My.Computer.FileSystem.FileExists(CurDir() & "/Productos/Producto9.txt") = False Then
                 CP9.Enabled = False
                 Producto9.Text = ""
@@ -185,6 +195,7 @@ Partial Public Class Form1
             Producto10.Text = File.ReadAllLines(CurDir() & "/Productos/Producto10.txt")(0)
             PP10.Text = File.ReadAllLines(CurDir() & "/Productos/Producto10.txt")(2)
         Catch ex As Exception
+        Finally
             If My.Computer.FileSystem.FileExists(CurDir() & "/Productos/Producto10.txt") = False Then
                 CP10.Enabled = False
                 Producto10.Text = ""
@@ -203,6 +214,7 @@ Partial Public Class Form1
             Producto11.Text = File.ReadAllLines(CurDir() & "/Productos/Producto11.txt")(0)
             PP11.Text = File.ReadAllLines(CurDir() & "/Productos/Producto11.txt")(2)
         Catch ex As Exception
+        Finally
             If My.Computer.FileSystem.FileExists(CurDir() & "/Productos/Producto11.txt") = False Then
                 CP11.Enabled = False
                 Producto11.Text = ""
@@ -221,6 +233,7 @@ Partial Public Class Form1
             Producto12.Text = File.ReadAllLines(CurDir() & "/Productos/Producto12.txt")(0)
             PP12.Text = File.ReadAllLines(CurDir() & "/Productos/Producto12.txt")(2)
         Catch ex As Exception
+        Finally
             If My.Computer.FileSystem.FileExists(CurDir() & "/Productos/Producto12.txt") = False Then
                 CP12.Enabled = False
                 Producto12.Text = ""
@@ -239,6 +252,7 @@ Partial Public Class Form1
             Producto13.Text = File.ReadAllLines(CurDir() & "/Productos/Producto13.txt")(0)
             PP13.Text = File.ReadAllLines(CurDir() & "/Productos/Producto13.txt")(2)
         Catch ex As Exception
+        Finally
             If My.Computer.FileSystem.FileExists(CurDir() & "/Productos/Producto13.txt") = False Then
                 CP13.Enabled = False
                 Producto13.Text = ""
@@ -257,6 +271,7 @@ Partial Public Class Form1
             Producto14.Text = File.ReadAllLines(CurDir() & "/Productos/Producto14.txt")(0)
             PP14.Text = File.ReadAllLines(CurDir() & "/Productos/Producto14.txt")(2)
         Catch ex As Exception
+        Finally
             If My.Computer.FileSystem.FileExists(CurDir() & "/Productos/Producto14.txt") = False Then
                 CP14.Enabled = False
                 Producto14.Text = ""
@@ -276,6 +291,7 @@ Partial Public Class Form1
             PP15.Text = File.ReadAllLines(CurDir() & "/Productos/Producto15.txt")(2)
 
         Catch ex As Exception
+        Finally
             If My.Computer.FileSystem.FileExists(CurDir() & "/Productos/Producto15.txt") = False Then
                 CP15.Enabled = False
                 Producto15.Text = ""
@@ -295,6 +311,7 @@ Partial Public Class Form1
             PP16.Text = File.ReadAllLines(CurDir() & "/Productos/Producto16.txt")(2)
 
         Catch ex As Exception
+        Finally
             If My.Computer.FileSystem.FileExists(CurDir() & "/Productos/Producto16.txt") = False Then
                 CP16.Enabled = False
                 Producto16.Text = ""
@@ -314,6 +331,7 @@ Partial Public Class Form1
             PP17.Text = File.ReadAllLines(CurDir() & "/Productos/Producto17.txt")(2)
 
         Catch ex As Exception
+        Finally
             If My.Computer.FileSystem.FileExists(CurDir() & "/Productos/Producto17.txt") = False Then
                 CP17.Enabled = False
                 Producto17.Text = ""
@@ -333,6 +351,7 @@ Partial Public Class Form1
             PP18.Text = File.ReadAllLines(CurDir() & "/Productos/Producto18.txt")(2)
 
         Catch ex As Exception
+        Finally
             If My.Computer.FileSystem.FileExists(CurDir() & "/Productos/Producto18.txt") = False Then
                 CP18.Enabled = False
                 Producto18.Text = ""
@@ -352,6 +371,7 @@ Partial Public Class Form1
             PP19.Text = File.ReadAllLines(CurDir() & "/Productos/Producto19.txt")(2)
 
         Catch ex As Exception
+        Finally
             If My.Computer.FileSystem.FileExists(CurDir() & "/Productos/Producto19.txt") = False Then
                 CP19.Enabled = False
                 Producto19.Text = ""
@@ -372,9 +392,10 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub GestorDePToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Menu.Click
         enmenu = True
-        ' ShowDialog blocks until Form2 closes. Focus and TopMost on the next two lines only take
-        ' effect after that.
+        ' ShowDialog blocks until Form2 closes. The sales screen then reloads what was saved, and
+        ' Focus and TopMost only take effect after that.
         Form2.ShowDialog()
+        VerificarProductos()
         Form2.Focus()
         Form2.TopMost = True
     End Sub

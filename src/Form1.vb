@@ -21,17 +21,6 @@ Partial Public Class Form1
     Public Const MOD_ALT = &H1
     Public Const MOD_CONTROL = &H2
     Public Const MOD_SHIFT = &H4
-    ''' <summary>
-    ''' The hotkey is tied to the window handle passed in, so that handle must already exist. A zero
-    ''' result means registration failed, for example when the key combination is already taken.
-    ''' Each id must be unique for this window.
-    ''' </summary>
-    Declare Function RegisterHotKey Lib "User32.dll" (ByVal hwnd As IntPtr, ByVal id As Integer, ByVal fsModifiers As Integer, ByVal vk As Integer) As Integer
-    ''' <summary>
-    ''' Must use the same hwnd and id that were passed to RegisterHotKey.
-    ''' </summary>
-    Declare Function UnregisterHotKey Lib "User32.dll" (ByVal hwnd As IntPtr, ByVal id As Integer) As Integer
-
     'Requerido por el Diseñador de Windows Forms
     Private components As System.ComponentModel.IContainer
 

@@ -246,7 +246,7 @@ Partial Public Class Form10
     Private Sub TableLayoutPanel2_Paint(sender As Object, e As PaintEventArgs) Handles TableLayoutPanel2.Paint
 
     End Sub
-    Private Sub Form10_Load(sender As Object, e As EventArgs)
+    Private Sub Form10_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Cargar runs after Inicializar, so a saved line replaces what Inicializar put in a field.
         ' Where the line is missing or invalid, Inicializar's value stays.
         Inicializar()

@@ -7,7 +7,7 @@ Partial Public Class Form10
     ''' Saves the three direct-selection sets, one file per set, every time this handler runs.
     ''' It never sets e.Cancel, so closing goes ahead even when a save fails.
     ''' </summary>
-    Private Sub Form10_Closing(sender As Object, e As CancelEventArgs)
+    Private Sub Form10_Closing(sender As Object, e As CancelEventArgs) Handles Me.Closing
         ' "\Config\" is resolved against the root of the current drive, while the
         ' CreateDirectory call below uses a relative "Config" under the current directory.
         If My.Computer.FileSystem.DirectoryExists("\Config\") Then

@@ -186,7 +186,7 @@ Partial Public Class Form2
     ''' for PVN. Any further lines are ignored. The path starts from CurDir(), the process working
     ''' directory, which can differ from the folder holding the executable.
     ''' </summary>
-    Private Sub Form2_Load(sender As Object, e As EventArgs)
+    Private Sub Form2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'Productos
         'Producto 1
         Try
@@ -350,7 +350,7 @@ Partial Public Class Form2
     Private Sub PV1_TextChanged(sender As Object, e As EventArgs) Handles PV1.TextChanged
     End Sub
 
-    Private Sub Form2_Closing(sender As Object, e As CancelEventArgs)
+    Private Sub Form2_Closing(sender As Object, e As CancelEventArgs) Handles Me.Closing
         enmenu = False
     End Sub
 End Class

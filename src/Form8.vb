@@ -41,6 +41,10 @@ Public Class Form8
 
         End Try
 
+        ' Under Mono the Close() above is ignored while this dialog is modal, and Form1 stays
+        ' disabled, so testmode would always read as disabled. Enabling Form1 lets the designer's
+        ' testmode setting decide, as it does on Windows with the new Form1 instance.
+        Form1.Enabled = True
         ' With testmode disabled, no update check is made.
         If Form1.testmode.Enabled = True Then
             Try
@@ -64,7 +68,7 @@ Public Class Form8
                 End If
 
 
-                My.Computer.Network.DownloadFile("https://updates.example/BC_NEO/zip/main", CurDir() & "\lastversion.ver")
+                My.Computer.Network.DownloadFile(My.Settings.UpdateUrl, CurDir() & "\lastversion.ver")
                 ' ExtractToDirectory throws if a target file already exists, which is why the
                 ' CurrentVersion folder is deleted first.
                 ZipFile.ExtractToDirectory(CurDir() & "\lastversion.ver", CurDir() & "\CurrentVersion\")
