@@ -9,9 +9,7 @@ Public Class Form13
             Exit Sub
         End If
         Dim AppDir As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
-        Dim wrc As System.IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(AppDir + "\Zenlafen Software\LanterioCalculator NEO\" & "Config.data", False)
-        wrc.Write(TextBox1.Text)
-        wrc.Close()
+        System.IO.File.WriteAllText(AppDir + "\Zenlafen Software\LanterioCalculator NEO\" & "Config.data", TextBox1.Text)
         MsgBox("Tu clave se ha guardado. Se verificará la próxima vez que inicies el programa.", MsgBoxStyle.Information, "Gracias por colaborar")
         Me.Close()
     End Sub

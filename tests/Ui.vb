@@ -60,10 +60,12 @@ Friend Module Ui
         For Each f In GetType(Module1).GetFields()
             f.SetValue(Nothing, Nothing)
         Next
+        If Folder IsNot Nothing Then Directory.Delete(Folder, True)
         Folder = Path.Combine(Path.GetTempPath(), "obdatro-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Folder)
         Environment.CurrentDirectory = Folder
-        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", Path.Combine(Folder, "config"))
+        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", Path.Combine(Folder, "appdata"))
+        ObdaTro.My.MySettings.Default("UpdateUrl") = "http://127.0.0.1:9/BC_NEO/zip/main"
         Seen.Clear()
         Handled.Clear()
         Answers(Nothing)
@@ -93,6 +95,53 @@ Friend Module Ui
         Next
     End Sub
 
+    ''' <summary>
+    ''' Runs open, which shows a T modally; work then acts in that window, which is closed after
+    ''' it. Message boxes meanwhile are closed with OK.
+    ''' </summary>
+    Sub Inside(Of T As Form)(open As Action, work As Action(Of T))
+        Dim ran = False
+        Dim failure As Exception = Nothing
+        Answers(Function(f)
+                    If TypeOf f IsNot T Then Return DialogResult.OK
+                    ran = True
+                    Try
+                        work(DirectCast(f, T))
+                    Catch ex As Exception
+                        failure = ex
+                    End Try
+                    Return DialogResult.Cancel
+                End Function)
+        open()
+        Answers(Nothing)
+        If failure IsNot Nothing Then Throw New TargetInvocationException(failure)
+        Assert.True(ran, GetType(T).Name & " did not open")
+    End Sub
+
+    ''' <summary>Starts the stand-in update server on a free 127.0.0.1 port, serving version.</summary>
+    Function Serve(version As String) As String
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        Dim address = "http://127.0.0.1:" & CType(probe.LocalEndpoint, Net.IPEndPoint).Port & "/"
+        probe.Stop()
+        Dim server As New Thread(Sub() UpdateServer.UpdateServer.Main({address, version}))
+        server.IsBackground = True
+        server.Start()
+        WaitFor(Function()
+                    Try
+                        Return New Net.WebClient().DownloadData(address).Length > 0
+                    Catch
+                        Return False
+                    End Try
+                End Function)
+        Return address & "BC_NEO/zip/main"
+    End Function
+
+    ''' <summary>Where Form1_Load keeps the donation key for this test.</summary>
+    Function KeyFile() As String
+        Return Path.Combine(Folder, "appdata", "Zenlafen Software", "LanterioCalculator NEO", "Config.data")
+    End Function
+
     ''' <summary>Pumps messages until done() holds, for the awaits of Form8.</summary>
     Sub WaitFor(done As Func(Of Boolean), Optional seconds As Integer = 20)
         Dim limit = DateTime.Now.AddSeconds(seconds)
@@ -117,13 +166,14 @@ Friend Module Ui
 
     ''' <summary>
     ''' Starts the program as My.Application does, with the update check of Form8 switched off
-    ''' through the designer's testmode label, and Licence.dat in place.
+    ''' through the designer's testmode label, and Licence.dat in place. Seen starts empty after.
     ''' </summary>
     Function Start(Optional licence As Boolean = True) As Form1
         If licence Then File.WriteAllText("Licence.dat", "")
         Dim main = Forms.Form1
         main.testmode.Enabled = False
         main.Show()
+        Seen.Clear()
         Return main
     End Function
 
