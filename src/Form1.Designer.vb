@@ -380,7 +380,6 @@ Partial Class Form1
         '
         'CP19
         '
-        Me.CP19.AutoSize = True
         Me.CP19.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP19.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP19.Dock = System.Windows.Forms.DockStyle.Top
@@ -396,7 +395,6 @@ Partial Class Form1
         '
         'CP18
         '
-        Me.CP18.AutoSize = True
         Me.CP18.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP18.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP18.Dock = System.Windows.Forms.DockStyle.Top
@@ -412,7 +410,6 @@ Partial Class Form1
         '
         'CP12
         '
-        Me.CP12.AutoSize = True
         Me.CP12.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP12.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP12.Dock = System.Windows.Forms.DockStyle.Top
@@ -428,7 +425,6 @@ Partial Class Form1
         '
         'CP13
         '
-        Me.CP13.AutoSize = True
         Me.CP13.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP13.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP13.Dock = System.Windows.Forms.DockStyle.Top
@@ -444,7 +440,6 @@ Partial Class Form1
         '
         'CP14
         '
-        Me.CP14.AutoSize = True
         Me.CP14.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP14.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP14.Dock = System.Windows.Forms.DockStyle.Top
@@ -460,7 +455,6 @@ Partial Class Form1
         '
         'CP15
         '
-        Me.CP15.AutoSize = True
         Me.CP15.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP15.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP15.Dock = System.Windows.Forms.DockStyle.Top
@@ -476,7 +470,6 @@ Partial Class Form1
         '
         'CP16
         '
-        Me.CP16.AutoSize = True
         Me.CP16.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP16.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP16.Dock = System.Windows.Forms.DockStyle.Top
@@ -492,7 +485,6 @@ Partial Class Form1
         '
         'CP17
         '
-        Me.CP17.AutoSize = True
         Me.CP17.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP17.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP17.Dock = System.Windows.Forms.DockStyle.Top
@@ -508,7 +500,6 @@ Partial Class Form1
         '
         'CP11
         '
-        Me.CP11.AutoSize = True
         Me.CP11.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP11.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP11.Dock = System.Windows.Forms.DockStyle.Top
@@ -524,7 +515,6 @@ Partial Class Form1
         '
         'CP10
         '
-        Me.CP10.AutoSize = True
         Me.CP10.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP10.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP10.Dock = System.Windows.Forms.DockStyle.Top
@@ -540,7 +530,6 @@ Partial Class Form1
         '
         'CP9
         '
-        Me.CP9.AutoSize = True
         Me.CP9.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP9.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP9.Dock = System.Windows.Forms.DockStyle.Top
@@ -556,7 +545,6 @@ Partial Class Form1
         '
         'CP8
         '
-        Me.CP8.AutoSize = True
         Me.CP8.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP8.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP8.Dock = System.Windows.Forms.DockStyle.Top
@@ -572,7 +560,6 @@ Partial Class Form1
         '
         'CP7
         '
-        Me.CP7.AutoSize = True
         Me.CP7.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP7.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP7.Dock = System.Windows.Forms.DockStyle.Top
@@ -588,7 +575,6 @@ Partial Class Form1
         '
         'CP6
         '
-        Me.CP6.AutoSize = True
         Me.CP6.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP6.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP6.Dock = System.Windows.Forms.DockStyle.Top
@@ -604,7 +590,6 @@ Partial Class Form1
         '
         'CP5
         '
-        Me.CP5.AutoSize = True
         Me.CP5.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP5.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP5.Dock = System.Windows.Forms.DockStyle.Top
@@ -620,7 +605,6 @@ Partial Class Form1
         '
         'CP4
         '
-        Me.CP4.AutoSize = True
         Me.CP4.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP4.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP4.Dock = System.Windows.Forms.DockStyle.Top
@@ -636,7 +620,6 @@ Partial Class Form1
         '
         'CP3
         '
-        Me.CP3.AutoSize = True
         Me.CP3.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP3.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP3.Dock = System.Windows.Forms.DockStyle.Top
@@ -652,7 +635,6 @@ Partial Class Form1
         '
         'CP2
         '
-        Me.CP2.AutoSize = True
         Me.CP2.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP2.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP2.Dock = System.Windows.Forms.DockStyle.Top
@@ -668,7 +650,6 @@ Partial Class Form1
         '
         'CP1
         '
-        Me.CP1.AutoSize = True
         Me.CP1.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP1.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP1.Dock = System.Windows.Forms.DockStyle.Top

@@ -312,7 +312,6 @@ Partial Class Form10
         '
         'CP19_3
         '
-        Me.CP19_3.AutoSize = True
         Me.CP19_3.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP19_3.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP19_3.Dock = System.Windows.Forms.DockStyle.Top
@@ -328,7 +327,6 @@ Partial Class Form10
         '
         'CP19_2
         '
-        Me.CP19_2.AutoSize = True
         Me.CP19_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP19_2.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP19_2.Dock = System.Windows.Forms.DockStyle.Top
@@ -344,7 +342,6 @@ Partial Class Form10
         '
         'CP18_3
         '
-        Me.CP18_3.AutoSize = True
         Me.CP18_3.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP18_3.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP18_3.Dock = System.Windows.Forms.DockStyle.Top
@@ -360,7 +357,6 @@ Partial Class Form10
         '
         'CP18_2
         '
-        Me.CP18_2.AutoSize = True
         Me.CP18_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP18_2.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP18_2.Dock = System.Windows.Forms.DockStyle.Top
@@ -376,7 +372,6 @@ Partial Class Form10
         '
         'CP17_3
         '
-        Me.CP17_3.AutoSize = True
         Me.CP17_3.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP17_3.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP17_3.Dock = System.Windows.Forms.DockStyle.Top
@@ -392,7 +387,6 @@ Partial Class Form10
         '
         'CP17_2
         '
-        Me.CP17_2.AutoSize = True
         Me.CP17_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP17_2.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP17_2.Dock = System.Windows.Forms.DockStyle.Top
@@ -408,7 +402,6 @@ Partial Class Form10
         '
         'CP16_3
         '
-        Me.CP16_3.AutoSize = True
         Me.CP16_3.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP16_3.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP16_3.Dock = System.Windows.Forms.DockStyle.Top
@@ -424,7 +417,6 @@ Partial Class Form10
         '
         'CP16_2
         '
-        Me.CP16_2.AutoSize = True
         Me.CP16_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP16_2.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP16_2.Dock = System.Windows.Forms.DockStyle.Top
@@ -440,7 +432,6 @@ Partial Class Form10
         '
         'CP15_3
         '
-        Me.CP15_3.AutoSize = True
         Me.CP15_3.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP15_3.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP15_3.Dock = System.Windows.Forms.DockStyle.Top
@@ -456,7 +447,6 @@ Partial Class Form10
         '
         'CP15_2
         '
-        Me.CP15_2.AutoSize = True
         Me.CP15_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP15_2.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP15_2.Dock = System.Windows.Forms.DockStyle.Top
@@ -472,7 +462,6 @@ Partial Class Form10
         '
         'CP14_3
         '
-        Me.CP14_3.AutoSize = True
         Me.CP14_3.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP14_3.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP14_3.Dock = System.Windows.Forms.DockStyle.Top
@@ -488,7 +477,6 @@ Partial Class Form10
         '
         'CP14_2
         '
-        Me.CP14_2.AutoSize = True
         Me.CP14_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP14_2.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP14_2.Dock = System.Windows.Forms.DockStyle.Top
@@ -504,7 +492,6 @@ Partial Class Form10
         '
         'CP13_3
         '
-        Me.CP13_3.AutoSize = True
         Me.CP13_3.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP13_3.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP13_3.Dock = System.Windows.Forms.DockStyle.Top
@@ -520,7 +507,6 @@ Partial Class Form10
         '
         'CP13_2
         '
-        Me.CP13_2.AutoSize = True
         Me.CP13_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP13_2.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP13_2.Dock = System.Windows.Forms.DockStyle.Top
@@ -536,7 +522,6 @@ Partial Class Form10
         '
         'CP12_3
         '
-        Me.CP12_3.AutoSize = True
         Me.CP12_3.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP12_3.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP12_3.Dock = System.Windows.Forms.DockStyle.Top
@@ -552,7 +537,6 @@ Partial Class Form10
         '
         'CP12_2
         '
-        Me.CP12_2.AutoSize = True
         Me.CP12_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP12_2.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP12_2.Dock = System.Windows.Forms.DockStyle.Top
@@ -568,7 +552,6 @@ Partial Class Form10
         '
         'CP11_3
         '
-        Me.CP11_3.AutoSize = True
         Me.CP11_3.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP11_3.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP11_3.Dock = System.Windows.Forms.DockStyle.Top
@@ -584,7 +567,6 @@ Partial Class Form10
         '
         'CP11_2
         '
-        Me.CP11_2.AutoSize = True
         Me.CP11_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP11_2.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP11_2.Dock = System.Windows.Forms.DockStyle.Top
@@ -600,7 +582,6 @@ Partial Class Form10
         '
         'CP10_3
         '
-        Me.CP10_3.AutoSize = True
         Me.CP10_3.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP10_3.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP10_3.Dock = System.Windows.Forms.DockStyle.Top
@@ -616,7 +597,6 @@ Partial Class Form10
         '
         'CP10_2
         '
-        Me.CP10_2.AutoSize = True
         Me.CP10_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP10_2.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP10_2.Dock = System.Windows.Forms.DockStyle.Top
@@ -632,7 +612,6 @@ Partial Class Form10
         '
         'CP9_3
         '
-        Me.CP9_3.AutoSize = True
         Me.CP9_3.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP9_3.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP9_3.Dock = System.Windows.Forms.DockStyle.Top
@@ -648,7 +627,6 @@ Partial Class Form10
         '
         'CP9_2
         '
-        Me.CP9_2.AutoSize = True
         Me.CP9_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP9_2.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP9_2.Dock = System.Windows.Forms.DockStyle.Top
@@ -664,7 +642,6 @@ Partial Class Form10
         '
         'CP8_3
         '
-        Me.CP8_3.AutoSize = True
         Me.CP8_3.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP8_3.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP8_3.Dock = System.Windows.Forms.DockStyle.Top
@@ -680,7 +657,6 @@ Partial Class Form10
         '
         'CP8_2
         '
-        Me.CP8_2.AutoSize = True
         Me.CP8_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP8_2.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP8_2.Dock = System.Windows.Forms.DockStyle.Top
@@ -696,7 +672,6 @@ Partial Class Form10
         '
         'CP7_3
         '
-        Me.CP7_3.AutoSize = True
         Me.CP7_3.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP7_3.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP7_3.Dock = System.Windows.Forms.DockStyle.Top
@@ -712,7 +687,6 @@ Partial Class Form10
         '
         'CP7_2
         '
-        Me.CP7_2.AutoSize = True
         Me.CP7_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP7_2.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP7_2.Dock = System.Windows.Forms.DockStyle.Top
@@ -728,7 +702,6 @@ Partial Class Form10
         '
         'CP6_3
         '
-        Me.CP6_3.AutoSize = True
         Me.CP6_3.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP6_3.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP6_3.Dock = System.Windows.Forms.DockStyle.Top
@@ -744,7 +717,6 @@ Partial Class Form10
         '
         'CP6_2
         '
-        Me.CP6_2.AutoSize = True
         Me.CP6_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP6_2.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP6_2.Dock = System.Windows.Forms.DockStyle.Top
@@ -760,7 +732,6 @@ Partial Class Form10
         '
         'CP5_3
         '
-        Me.CP5_3.AutoSize = True
         Me.CP5_3.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP5_3.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP5_3.Dock = System.Windows.Forms.DockStyle.Top
@@ -776,7 +747,6 @@ Partial Class Form10
         '
         'CP5_2
         '
-        Me.CP5_2.AutoSize = True
         Me.CP5_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP5_2.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP5_2.Dock = System.Windows.Forms.DockStyle.Top
@@ -792,7 +762,6 @@ Partial Class Form10
         '
         'CP4_3
         '
-        Me.CP4_3.AutoSize = True
         Me.CP4_3.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP4_3.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP4_3.Dock = System.Windows.Forms.DockStyle.Top
@@ -808,7 +777,6 @@ Partial Class Form10
         '
         'CP4_2
         '
-        Me.CP4_2.AutoSize = True
         Me.CP4_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP4_2.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP4_2.Dock = System.Windows.Forms.DockStyle.Top
@@ -824,7 +792,6 @@ Partial Class Form10
         '
         'CP3_3
         '
-        Me.CP3_3.AutoSize = True
         Me.CP3_3.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP3_3.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP3_3.Dock = System.Windows.Forms.DockStyle.Top
@@ -840,7 +807,6 @@ Partial Class Form10
         '
         'CP3_2
         '
-        Me.CP3_2.AutoSize = True
         Me.CP3_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP3_2.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP3_2.Dock = System.Windows.Forms.DockStyle.Top
@@ -856,7 +822,6 @@ Partial Class Form10
         '
         'CP2_3
         '
-        Me.CP2_3.AutoSize = True
         Me.CP2_3.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP2_3.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP2_3.Dock = System.Windows.Forms.DockStyle.Top
@@ -872,7 +837,6 @@ Partial Class Form10
         '
         'CP2_2
         '
-        Me.CP2_2.AutoSize = True
         Me.CP2_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP2_2.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP2_2.Dock = System.Windows.Forms.DockStyle.Top
@@ -888,7 +852,6 @@ Partial Class Form10
         '
         'CP1_3
         '
-        Me.CP1_3.AutoSize = True
         Me.CP1_3.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP1_3.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP1_3.Dock = System.Windows.Forms.DockStyle.Top
@@ -904,7 +867,6 @@ Partial Class Form10
         '
         'CP1_2
         '
-        Me.CP1_2.AutoSize = True
         Me.CP1_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP1_2.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP1_2.Dock = System.Windows.Forms.DockStyle.Top
@@ -1568,7 +1530,6 @@ Partial Class Form10
         '
         'CP1_1
         '
-        Me.CP1_1.AutoSize = True
         Me.CP1_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP1_1.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP1_1.Dock = System.Windows.Forms.DockStyle.Top
@@ -1584,7 +1545,6 @@ Partial Class Form10
         '
         'CP2_1
         '
-        Me.CP2_1.AutoSize = True
         Me.CP2_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP2_1.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP2_1.Dock = System.Windows.Forms.DockStyle.Top
@@ -1600,7 +1560,6 @@ Partial Class Form10
         '
         'CP3_1
         '
-        Me.CP3_1.AutoSize = True
         Me.CP3_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP3_1.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP3_1.Dock = System.Windows.Forms.DockStyle.Top
@@ -1616,7 +1575,6 @@ Partial Class Form10
         '
         'CP4_1
         '
-        Me.CP4_1.AutoSize = True
         Me.CP4_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP4_1.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP4_1.Dock = System.Windows.Forms.DockStyle.Top
@@ -1632,7 +1590,6 @@ Partial Class Form10
         '
         'CP5_1
         '
-        Me.CP5_1.AutoSize = True
         Me.CP5_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP5_1.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP5_1.Dock = System.Windows.Forms.DockStyle.Top
@@ -1648,7 +1605,6 @@ Partial Class Form10
         '
         'CP6_1
         '
-        Me.CP6_1.AutoSize = True
         Me.CP6_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP6_1.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP6_1.Dock = System.Windows.Forms.DockStyle.Top
@@ -1664,7 +1620,6 @@ Partial Class Form10
         '
         'CP7_1
         '
-        Me.CP7_1.AutoSize = True
         Me.CP7_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP7_1.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP7_1.Dock = System.Windows.Forms.DockStyle.Top
@@ -1680,7 +1635,6 @@ Partial Class Form10
         '
         'CP8_1
         '
-        Me.CP8_1.AutoSize = True
         Me.CP8_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP8_1.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP8_1.Dock = System.Windows.Forms.DockStyle.Top
@@ -1696,7 +1650,6 @@ Partial Class Form10
         '
         'CP9_1
         '
-        Me.CP9_1.AutoSize = True
         Me.CP9_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP9_1.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP9_1.Dock = System.Windows.Forms.DockStyle.Top
@@ -1712,7 +1665,6 @@ Partial Class Form10
         '
         'CP10_1
         '
-        Me.CP10_1.AutoSize = True
         Me.CP10_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP10_1.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP10_1.Dock = System.Windows.Forms.DockStyle.Top
@@ -1728,7 +1680,6 @@ Partial Class Form10
         '
         'CP11_1
         '
-        Me.CP11_1.AutoSize = True
         Me.CP11_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP11_1.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP11_1.Dock = System.Windows.Forms.DockStyle.Top
@@ -1744,7 +1695,6 @@ Partial Class Form10
         '
         'CP12_1
         '
-        Me.CP12_1.AutoSize = True
         Me.CP12_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP12_1.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP12_1.Dock = System.Windows.Forms.DockStyle.Top
@@ -1760,7 +1710,6 @@ Partial Class Form10
         '
         'CP13_1
         '
-        Me.CP13_1.AutoSize = True
         Me.CP13_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP13_1.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP13_1.Dock = System.Windows.Forms.DockStyle.Top
@@ -1776,7 +1725,6 @@ Partial Class Form10
         '
         'CP14_1
         '
-        Me.CP14_1.AutoSize = True
         Me.CP14_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP14_1.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP14_1.Dock = System.Windows.Forms.DockStyle.Top
@@ -1792,7 +1740,6 @@ Partial Class Form10
         '
         'CP16_1
         '
-        Me.CP16_1.AutoSize = True
         Me.CP16_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP16_1.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP16_1.Dock = System.Windows.Forms.DockStyle.Top
@@ -1808,7 +1755,6 @@ Partial Class Form10
         '
         'CP15_1
         '
-        Me.CP15_1.AutoSize = True
         Me.CP15_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP15_1.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP15_1.Dock = System.Windows.Forms.DockStyle.Top
@@ -1824,7 +1770,6 @@ Partial Class Form10
         '
         'CP17_1
         '
-        Me.CP17_1.AutoSize = True
         Me.CP17_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP17_1.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP17_1.Dock = System.Windows.Forms.DockStyle.Top
@@ -1840,7 +1785,6 @@ Partial Class Form10
         '
         'CP18_1
         '
-        Me.CP18_1.AutoSize = True
         Me.CP18_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP18_1.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP18_1.Dock = System.Windows.Forms.DockStyle.Top
@@ -1856,7 +1800,6 @@ Partial Class Form10
         '
         'CP19_1
         '
-        Me.CP19_1.AutoSize = True
         Me.CP19_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.CP19_1.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CP19_1.Dock = System.Windows.Forms.DockStyle.Top

@@ -45,7 +45,7 @@ Partial Class Form11
         Me.Button1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Button1.Font = New System.Drawing.Font("Segoe UI Semilight", 10.875!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button1.ForeColor = System.Drawing.SystemColors.ButtonHighlight
-        Me.Button1.Location = New System.Drawing.Point(250, 180)
+        Me.Button1.Location = New System.Drawing.Point(250, 120)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(360, 150)
         Me.Button1.Text = "Textos y Comandos Rápidos"
@@ -58,7 +58,7 @@ Partial Class Form11
         Me.Button2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Button2.Font = New System.Drawing.Font("Segoe UI Semilight", 10.875!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button2.ForeColor = System.Drawing.SystemColors.ButtonHighlight
-        Me.Button2.Location = New System.Drawing.Point(670, 180)
+        Me.Button2.Location = New System.Drawing.Point(670, 120)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(360, 150)
         Me.Button2.Text = "Acciones Rápidas"
@@ -71,7 +71,7 @@ Partial Class Form11
         Me.Button4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Button4.Font = New System.Drawing.Font("Segoe UI Semilight", 10.875!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button4.ForeColor = System.Drawing.SystemColors.ButtonHighlight
-        Me.Button4.Location = New System.Drawing.Point(670, 360)
+        Me.Button4.Location = New System.Drawing.Point(670, 300)
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(360, 150)
         Me.Button4.Text = "Selección Directa"
@@ -83,7 +83,7 @@ Partial Class Form11
         Me.AutoScaleDimensions = New System.Drawing.SizeF(12.0!, 30.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(24, Byte), Integer), CType(CType(24, Byte), Integer), CType(CType(24, Byte), Integer))
-        Me.ClientSize = New System.Drawing.Size(1280, 620)
+        Me.ClientSize = New System.Drawing.Size(1280, 500)
         Me.Controls.Add(Me.Button4)
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Button1)
@@ -98,6 +98,7 @@ Partial Class Form11
         Me.ShowIcon = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Utilidades"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
 
     End Sub

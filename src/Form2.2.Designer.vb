@@ -1106,7 +1106,6 @@ Partial Class Form2
         '
         'PC11
         '
-        Me.PC11.AutoSize = True
         Me.PC11.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PC11.Dock = System.Windows.Forms.DockStyle.Top
         Me.PC11.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
@@ -1120,7 +1119,6 @@ Partial Class Form2
         '
         'PV11
         '
-        Me.PV11.AutoSize = True
         Me.PV11.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PV11.Dock = System.Windows.Forms.DockStyle.Top
         Me.PV11.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
@@ -1134,7 +1132,6 @@ Partial Class Form2
         '
         'PC12
         '
-        Me.PC12.AutoSize = True
         Me.PC12.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PC12.Dock = System.Windows.Forms.DockStyle.Top
         Me.PC12.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
@@ -1148,7 +1145,6 @@ Partial Class Form2
         '
         'PV12
         '
-        Me.PV12.AutoSize = True
         Me.PV12.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PV12.Dock = System.Windows.Forms.DockStyle.Top
         Me.PV12.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
@@ -1162,7 +1158,6 @@ Partial Class Form2
         '
         'PC13
         '
-        Me.PC13.AutoSize = True
         Me.PC13.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PC13.Dock = System.Windows.Forms.DockStyle.Top
         Me.PC13.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
@@ -1176,7 +1171,6 @@ Partial Class Form2
         '
         'PV13
         '
-        Me.PV13.AutoSize = True
         Me.PV13.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PV13.Dock = System.Windows.Forms.DockStyle.Top
         Me.PV13.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
@@ -1190,7 +1184,6 @@ Partial Class Form2
         '
         'PC14
         '
-        Me.PC14.AutoSize = True
         Me.PC14.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PC14.Dock = System.Windows.Forms.DockStyle.Top
         Me.PC14.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
@@ -1204,7 +1197,6 @@ Partial Class Form2
         '
         'PV14
         '
-        Me.PV14.AutoSize = True
         Me.PV14.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PV14.Dock = System.Windows.Forms.DockStyle.Top
         Me.PV14.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
@@ -1218,7 +1210,6 @@ Partial Class Form2
         '
         'PC15
         '
-        Me.PC15.AutoSize = True
         Me.PC15.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PC15.Dock = System.Windows.Forms.DockStyle.Top
         Me.PC15.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
@@ -1232,7 +1223,6 @@ Partial Class Form2
         '
         'PV15
         '
-        Me.PV15.AutoSize = True
         Me.PV15.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PV15.Dock = System.Windows.Forms.DockStyle.Top
         Me.PV15.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
@@ -1246,7 +1236,6 @@ Partial Class Form2
         '
         'PC16
         '
-        Me.PC16.AutoSize = True
         Me.PC16.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PC16.Dock = System.Windows.Forms.DockStyle.Top
         Me.PC16.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
@@ -1260,7 +1249,6 @@ Partial Class Form2
         '
         'PV16
         '
-        Me.PV16.AutoSize = True
         Me.PV16.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PV16.Dock = System.Windows.Forms.DockStyle.Top
         Me.PV16.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
@@ -1274,7 +1262,6 @@ Partial Class Form2
         '
         'PC17
         '
-        Me.PC17.AutoSize = True
         Me.PC17.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PC17.Dock = System.Windows.Forms.DockStyle.Top
         Me.PC17.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
@@ -1288,7 +1275,6 @@ Partial Class Form2
         '
         'PV17
         '
-        Me.PV17.AutoSize = True
         Me.PV17.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PV17.Dock = System.Windows.Forms.DockStyle.Top
         Me.PV17.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
@@ -1302,7 +1288,6 @@ Partial Class Form2
         '
         'PC18
         '
-        Me.PC18.AutoSize = True
         Me.PC18.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PC18.Dock = System.Windows.Forms.DockStyle.Top
         Me.PC18.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
@@ -1316,7 +1301,6 @@ Partial Class Form2
         '
         'PV18
         '
-        Me.PV18.AutoSize = True
         Me.PV18.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PV18.Dock = System.Windows.Forms.DockStyle.Top
         Me.PV18.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
@@ -1330,7 +1314,6 @@ Partial Class Form2
         '
         'PC19
         '
-        Me.PC19.AutoSize = True
         Me.PC19.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PC19.Dock = System.Windows.Forms.DockStyle.Top
         Me.PC19.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
@@ -1344,7 +1327,6 @@ Partial Class Form2
         '
         'PV19
         '
-        Me.PV19.AutoSize = True
         Me.PV19.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PV19.Dock = System.Windows.Forms.DockStyle.Top
         Me.PV19.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
@@ -1358,7 +1340,6 @@ Partial Class Form2
         '
         'PC6
         '
-        Me.PC6.AutoSize = True
         Me.PC6.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PC6.Dock = System.Windows.Forms.DockStyle.Top
         Me.PC6.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
@@ -1372,7 +1353,6 @@ Partial Class Form2
         '
         'PV6
         '
-        Me.PV6.AutoSize = True
         Me.PV6.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PV6.Dock = System.Windows.Forms.DockStyle.Top
         Me.PV6.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
@@ -1386,7 +1366,6 @@ Partial Class Form2
         '
         'PC7
         '
-        Me.PC7.AutoSize = True
         Me.PC7.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PC7.Dock = System.Windows.Forms.DockStyle.Top
         Me.PC7.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
@@ -1400,7 +1379,6 @@ Partial Class Form2
         '
         'PV7
         '
-        Me.PV7.AutoSize = True
         Me.PV7.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PV7.Dock = System.Windows.Forms.DockStyle.Top
         Me.PV7.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
@@ -1414,7 +1392,6 @@ Partial Class Form2
         '
         'PC8
         '
-        Me.PC8.AutoSize = True
         Me.PC8.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PC8.Dock = System.Windows.Forms.DockStyle.Top
         Me.PC8.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
@@ -1428,7 +1405,6 @@ Partial Class Form2
         '
         'PV8
         '
-        Me.PV8.AutoSize = True
         Me.PV8.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PV8.Dock = System.Windows.Forms.DockStyle.Top
         Me.PV8.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
@@ -1442,7 +1418,6 @@ Partial Class Form2
         '
         'PC9
         '
-        Me.PC9.AutoSize = True
         Me.PC9.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PC9.Dock = System.Windows.Forms.DockStyle.Top
         Me.PC9.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
@@ -1456,7 +1431,6 @@ Partial Class Form2
         '
         'PV9
         '
-        Me.PV9.AutoSize = True
         Me.PV9.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PV9.Dock = System.Windows.Forms.DockStyle.Top
         Me.PV9.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
@@ -1470,7 +1444,6 @@ Partial Class Form2
         '
         'PC10
         '
-        Me.PC10.AutoSize = True
         Me.PC10.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PC10.Dock = System.Windows.Forms.DockStyle.Top
         Me.PC10.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
@@ -1484,7 +1457,6 @@ Partial Class Form2
         '
         'PV10
         '
-        Me.PV10.AutoSize = True
         Me.PV10.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PV10.Dock = System.Windows.Forms.DockStyle.Top
         Me.PV10.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
@@ -1498,7 +1470,6 @@ Partial Class Form2
         '
         'PV5
         '
-        Me.PV5.AutoSize = True
         Me.PV5.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PV5.Dock = System.Windows.Forms.DockStyle.Top
         Me.PV5.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
@@ -1512,7 +1483,6 @@ Partial Class Form2
         '
         'PC5
         '
-        Me.PC5.AutoSize = True
         Me.PC5.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PC5.Dock = System.Windows.Forms.DockStyle.Top
         Me.PC5.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
@@ -1526,7 +1496,6 @@ Partial Class Form2
         '
         'PV4
         '
-        Me.PV4.AutoSize = True
         Me.PV4.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PV4.Dock = System.Windows.Forms.DockStyle.Top
         Me.PV4.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
@@ -1540,7 +1509,6 @@ Partial Class Form2
         '
         'PC4
         '
-        Me.PC4.AutoSize = True
         Me.PC4.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PC4.Dock = System.Windows.Forms.DockStyle.Top
         Me.PC4.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
@@ -1554,7 +1522,6 @@ Partial Class Form2
         '
         'PV3
         '
-        Me.PV3.AutoSize = True
         Me.PV3.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PV3.Dock = System.Windows.Forms.DockStyle.Top
         Me.PV3.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
@@ -1568,7 +1535,6 @@ Partial Class Form2
         '
         'PC3
         '
-        Me.PC3.AutoSize = True
         Me.PC3.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PC3.Dock = System.Windows.Forms.DockStyle.Top
         Me.PC3.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
@@ -1582,7 +1548,6 @@ Partial Class Form2
         '
         'PV2
         '
-        Me.PV2.AutoSize = True
         Me.PV2.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PV2.Dock = System.Windows.Forms.DockStyle.Top
         Me.PV2.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
@@ -1596,7 +1561,6 @@ Partial Class Form2
         '
         'PC2
         '
-        Me.PC2.AutoSize = True
         Me.PC2.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PC2.Dock = System.Windows.Forms.DockStyle.Top
         Me.PC2.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
@@ -1610,7 +1574,6 @@ Partial Class Form2
         '
         'PV1
         '
-        Me.PV1.AutoSize = True
         Me.PV1.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PV1.Dock = System.Windows.Forms.DockStyle.Top
         Me.PV1.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
@@ -1624,7 +1587,6 @@ Partial Class Form2
         '
         'PC1
         '
-        Me.PC1.AutoSize = True
         Me.PC1.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.PC1.Dock = System.Windows.Forms.DockStyle.Top
         Me.PC1.Font = New System.Drawing.Font("Calibri", 10.125!, System.Drawing.FontStyle.Bold)
