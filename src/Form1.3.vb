@@ -122,10 +122,10 @@ Partial Public Class Form1
 
     Public Function PreFactrurar()
         ' The relative "Textos" path resolves against the current directory, the same folder the
-        ' file path uses.
-        If My.Computer.FileSystem.DirectoryExists("Textos") And My.Computer.FileSystem.FileExists(CurDir() + "/Textos/Textos.txt") = True Then
-            ' The file must have at least three lines: the header, the footer and the payment
-            ' text, in that order.
+        ' file path uses. A file with fewer than three lines counts as missing.
+        If My.Computer.FileSystem.DirectoryExists("Textos") And My.Computer.FileSystem.FileExists(CurDir() + "/Textos/Textos.txt") = True AndAlso File.ReadAllLines(CurDir() + "/Textos/Textos.txt").Length >= 3 Then
+            ' The first three lines are the header, the footer and the payment text, in that
+            ' order.
             textotemp = File.ReadAllLines(CurDir() + "/Textos/Textos.txt")(0)
             textotemp2 = File.ReadAllLines(CurDir() + "/Textos/Textos.txt")(1)
             textotemp3 = File.ReadAllLines(CurDir() + "/Textos/Textos.txt")(2)

@@ -195,10 +195,10 @@ Partial Public Class Form2
             ' failure keep their new text, and the rest keep whatever they held. For example, a
             ' file with only two lines fills Producto1 and PC1 but leaves PV1 unchanged.
             Producto1.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto1.txt")(0)
-            ' The price line goes in as text, with no conversion to Decimal in this method, so the
-            ' NumericUpDown handles parsing the string.
-            PC1.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto1.txt")(1)
-            PV1.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto1.txt")(2)
+            ' The price line is converted to Decimal as Value is set. Under Mono a NumericUpDown's
+            ' first Text is shown but never reaches Value, which the save and profit buttons read.
+            PC1.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto1.txt")(1)
+            PV1.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto1.txt")(2)
         Catch ex As Exception
         End Try
 
@@ -207,94 +207,94 @@ Partial Public Class Form2
             ' Each product has its own Try, so a bad or absent file for one product does not stop
             ' the others from loading.
             Producto2.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto2.txt")(0)
-            PC2.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto2.txt")(1)
-            PV2.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto2.txt")(2)
+            PC2.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto2.txt")(1)
+            PV2.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto2.txt")(2)
         Catch ex As Exception
         End Try
 
         'Producto 3
         Try
             Producto3.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto3.txt")(0)
-            PC3.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto3.txt")(1)
-            PV3.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto3.txt")(2)
+            PC3.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto3.txt")(1)
+            PV3.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto3.txt")(2)
         Catch ex As Exception
         End Try
         'Producto 4
         Try
             Producto4.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto4.txt")(0)
-            PC4.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto4.txt")(1)
-            PV4.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto4.txt")(2)
+            PC4.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto4.txt")(1)
+            PV4.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto4.txt")(2)
         Catch ex As Exception
         End Try
         'Producto 5
         Try
             Producto5.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto5.txt")(0)
-            PC5.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto5.txt")(1)
-            PV5.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto5.txt")(2)
+            PC5.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto5.txt")(1)
+            PV5.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto5.txt")(2)
         Catch ex As Exception
         End Try
         'Producto 6
         Try
             Producto6.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto6.txt")(0)
-            PC6.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto6.txt")(1)
-            PV6.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto6.txt")(2)
+            PC6.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto6.txt")(1)
+            PV6.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto6.txt")(2)
         Catch ex As Exception
         End Try
         'Producto 7
         Try
             Producto7.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto7.txt")(0)
-            PC7.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto7.txt")(1)
-            PV7.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto7.txt")(2)
+            PC7.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto7.txt")(1)
+            PV7.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto7.txt")(2)
         Catch ex As Exception
         End Try
         'Producto 8
         Try
             Producto8.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto8.txt")(0)
-            PC8.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto8.txt")(1)
-            PV8.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto8.txt")(2)
+            PC8.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto8.txt")(1)
+            PV8.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto8.txt")(2)
         Catch ex As Exception
         End Try
         'Producto 9
         Try
             Producto9.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto9.txt")(0)
-            PC9.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto9.txt")(1)
-            PV9.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto9.txt")(2)
+            PC9.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto9.txt")(1)
+            PV9.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto9.txt")(2)
         Catch ex As Exception
         End Try
         'Producto 10
         Try
             Producto10.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto10.txt")(0)
-            PC10.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto10.txt")(1)
-            PV10.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto10.txt")(2)
+            PC10.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto10.txt")(1)
+            PV10.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto10.txt")(2)
         Catch ex As Exception
         End Try
         'Producto 11
         Try
             Producto11.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto11.txt")(0)
-            PC11.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto11.txt")(1)
-            PV11.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto11.txt")(2)
+            PC11.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto11.txt")(1)
+            PV11.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto11.txt")(2)
         Catch ex As Exception
         End Try
         'Producto 12
         Try
             Producto12.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto12.txt")(0)
-            PC12.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto12.txt")(1)
-            PV12.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto12.txt")(2)
+            PC12.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto12.txt")(1)
+            PV12.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto12.txt")(2)
         Catch ex As Exception
         End Try
         'Producto 13
         Try
             Producto13.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto13.txt")(0)
-            PC13.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto13.txt")(1)
-            PV13.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto13.txt")(2)
+            PC13.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto13.txt")(1)
+            PV13.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto13.txt")(2)
         Catch ex As Exception
         End Try
 
         'Producto 14
         Try
             Producto14.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto14.txt")(0)
-            PC14.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto14.txt")(1)
-            PV14.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto14.txt")(2)
+            PC14.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto14.txt")(1)
+            PV14.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto14.txt")(2)
         Catch ex As Exception
         End Try
 
@@ -302,8 +302,8 @@ Partial Public Class Form2
 
         Try
             Producto15.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto15.txt")(0)
-            PC15.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto15.txt")(1)
-            PV15.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto15.txt")(2)
+            PC15.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto15.txt")(1)
+            PV15.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto15.txt")(2)
         Catch ex As Exception
         End Try
 
@@ -312,8 +312,8 @@ Partial Public Class Form2
 
         Try
             Producto16.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto16.txt")(0)
-            PC16.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto16.txt")(1)
-            PV16.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto16.txt")(2)
+            PC16.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto16.txt")(1)
+            PV16.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto16.txt")(2)
         Catch ex As Exception
         End Try
 
@@ -321,24 +321,24 @@ Partial Public Class Form2
         'Producto 17
         Try
             Producto17.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto17.txt")(0)
-            PC17.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto17.txt")(1)
-            PV17.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto17.txt")(2)
+            PC17.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto17.txt")(1)
+            PV17.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto17.txt")(2)
         Catch ex As Exception
         End Try
 
         'Producto 18
         Try
             Producto18.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto18.txt")(0)
-            PC18.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto18.txt")(1)
-            PV18.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto18.txt")(2)
+            PC18.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto18.txt")(1)
+            PV18.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto18.txt")(2)
         Catch ex As Exception
         End Try
 
         'Producto 19
         Try
             Producto19.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto19.txt")(0)
-            PC19.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto19.txt")(1)
-            PV19.Text = IO.File.ReadAllLines(CurDir() & "/Productos/Producto19.txt")(2)
+            PC19.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto19.txt")(1)
+            PV19.Value = IO.File.ReadAllLines(CurDir() & "/Productos/Producto19.txt")(2)
         Catch ex As Exception
         End Try
 

@@ -223,6 +223,7 @@ Partial Public Class Form2
                 objWriter.Close()
                 problema = False
                 cambios = True
+                Form3.ShowDialog()
             End If
         Else
             Try

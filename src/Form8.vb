@@ -110,7 +110,7 @@ Public Class Form8
 
 
                     If My.Computer.FileSystem.FileExists(CurDir() & "\updater.ver") Then My.Computer.FileSystem.DeleteFile(CurDir() & "\updater.ver")
-                    System.IO.File.Create(CurDir() & "\updater.ver")
+                    System.IO.File.Create(CurDir() & "\updater.ver").Close()
 
 
                     ' The updater is started before Kill, which ends this process at once without

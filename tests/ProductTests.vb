@@ -30,6 +30,7 @@ Public Class ProductTests
                    Inside(Of Form2)(AddressOf main.Menu.PerformClick,
                                     Sub(manager)
                                         Assert.Equal({"Leche", "20", "25"}, {manager.Producto2.Text, manager.PC2.Text, manager.PV2.Text})
+                                        Assert.Equal({20D, 25D}, {manager.PC2.Value, manager.PV2.Value})
                                         manager.Producto1.Text = "Pan"
                                         manager.PC1.Value = 10
                                         manager.Producto2.Text = ""
