@@ -4,10 +4,10 @@ Imports System.Runtime.InteropServices
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
     ''' <summary>
-    ''' Win32 RegisterHotKey. The modifier values used below are MOD_ALT = 1, MOD_CONTROL = 2 and
-    ''' MOD_SHIFT = 4, and they are OR-ed together, so 6 means Ctrl+Shift. A zero return means the
-    ''' combination was not registered, for example because another window already holds it. Windows
-    ''' then posts WM_HOTKEY to hwnd with the given id.
+    ''' Win32 RegisterHotKey. The modifiers used below are MOD_ALT, MOD_CONTROL and MOD_SHIFT, OR-ed
+    ''' together for a combination such as Ctrl+Shift. A zero return means the combination was not
+    ''' registered, for example because another window already holds it. Windows then posts
+    ''' WM_HOTKEY to hwnd with the given id.
     ''' </summary>
     <DllImport("User32.dll")>
     Public Shared Function RegisterHotKey(ByVal hwnd As IntPtr, ByVal id As Integer, ByVal fsModifiers As Integer, ByVal vk As Integer) As Integer
@@ -421,32 +421,31 @@ Partial Public Class Form1
         If My.Computer.FileSystem.FileExists(CurDir() & "/Licence.dat") Then
             ' Alt+digit, with ids 1 to 9 and id 0 for Alt+0 on the line below. Asc of a digit
             ' equals its virtual-key code, so Asc("1") = 49 is the '1' key.
-            RegisterHotKey(Me.Handle, 1, 1, Asc("1"))
-            RegisterHotKey(Me.Handle, 2, 1, Asc("2"))
-            RegisterHotKey(Me.Handle, 3, 1, Asc("3"))
-            RegisterHotKey(Me.Handle, 4, 1, Asc("4"))
-            RegisterHotKey(Me.Handle, 5, 1, Asc("5"))
-            RegisterHotKey(Me.Handle, 6, 1, Asc("6"))
-            RegisterHotKey(Me.Handle, 7, 1, Asc("7"))
-            RegisterHotKey(Me.Handle, 8, 1, Asc("8"))
-            RegisterHotKey(Me.Handle, 9, 1, Asc("9"))
-            RegisterHotKey(Me.Handle, 0, 1, Asc("0"))
+            RegisterHotKey(Me.Handle, 1, MOD_ALT, Asc("1"))
+            RegisterHotKey(Me.Handle, 2, MOD_ALT, Asc("2"))
+            RegisterHotKey(Me.Handle, 3, MOD_ALT, Asc("3"))
+            RegisterHotKey(Me.Handle, 4, MOD_ALT, Asc("4"))
+            RegisterHotKey(Me.Handle, 5, MOD_ALT, Asc("5"))
+            RegisterHotKey(Me.Handle, 6, MOD_ALT, Asc("6"))
+            RegisterHotKey(Me.Handle, 7, MOD_ALT, Asc("7"))
+            RegisterHotKey(Me.Handle, 8, MOD_ALT, Asc("8"))
+            RegisterHotKey(Me.Handle, 9, MOD_ALT, Asc("9"))
+            RegisterHotKey(Me.Handle, 0, MOD_ALT, Asc("0"))
 
             ' Ctrl+F is id 100 and Ctrl+S is id 200. Uppercase letters share their virtual-key
             ' codes, so Asc("F") = 70 is the F key.
-            RegisterHotKey(Me.Handle, 100, 2, Asc("F"))
-            RegisterHotKey(Me.Handle, 200, 2, Asc("S"))
+            RegisterHotKey(Me.Handle, 100, MOD_CONTROL, Asc("F"))
+            RegisterHotKey(Me.Handle, 200, MOD_CONTROL, Asc("S"))
 
             ' Ctrl+Shift+1, 2 and 3 are ids 300 to 302. These use the same digit keys as the Alt
             ' set but are distinct registrations because the modifiers differ.
-            RegisterHotKey(Me.Handle, 300, 6, Asc("1"))
-            RegisterHotKey(Me.Handle, 301, 6, Asc("2"))
-            RegisterHotKey(Me.Handle, 302, 6, Asc("3"))
+            RegisterHotKey(Me.Handle, 300, MOD_CONTROL Or MOD_SHIFT, Asc("1"))
+            RegisterHotKey(Me.Handle, 301, MOD_CONTROL Or MOD_SHIFT, Asc("2"))
+            RegisterHotKey(Me.Handle, 302, MOD_CONTROL Or MOD_SHIFT, Asc("3"))
 
-            ' Asc("&") = 38 is VK_UP and Asc("(") = 40 is VK_DOWN. These two lines register
-            ' Ctrl+Up (id 400) and Ctrl+Down (id 401), not the punctuation keys.
-            RegisterHotKey(Me.Handle, 400, 2, Asc("&"))
-            RegisterHotKey(Me.Handle, 401, 2, Asc("("))
+            ' Ctrl+Up is id 400 and Ctrl+Down is id 401.
+            RegisterHotKey(Me.Handle, 400, MOD_CONTROL, Keys.Up)
+            RegisterHotKey(Me.Handle, 401, MOD_CONTROL, Keys.Down)
 
             ' Products load only in the licensed path, after the hotkeys are in place.
             VerificarProductos()
