@@ -328,7 +328,7 @@ Partial Class Form1
                     If enmenu = True Then
                         Exit Select
                     End If
-                    PreFactrurar()
+                    PreFacturar()
 
                 Case "200"
                     If enmenu = True Then

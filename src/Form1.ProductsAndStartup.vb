@@ -461,7 +461,7 @@ Partial Public Class Form1
     Private Sub ActualizarInformaciónToolStripMenuItem_Click(sender As Object, e As EventArgs)
     End Sub
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        PreFactrurar()
+        PreFacturar()
     End Sub
     Function MsgError()
         ' 262144 is &H40000, the Win32 MB_TOPMOST flag, with an OK-only button, so the box stays

@@ -120,7 +120,7 @@ Partial Public Class Form1
         End If
     End Function
 
-    Public Function PreFactrurar()
+    Public Function PreFacturar()
         ' The relative "Textos" path resolves against the current directory, the same folder the
         ' file path uses. A file with fewer than three lines counts as missing.
         If My.Computer.FileSystem.DirectoryExists("Textos") And My.Computer.FileSystem.FileExists(CurDir() + "/Textos/Textos.txt") = True AndAlso File.ReadAllLines(CurDir() + "/Textos/Textos.txt").Length >= 3 Then
