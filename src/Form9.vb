@@ -75,10 +75,7 @@ Public Class Form9
         Linea3.Text = pe2
     End Sub
 
-    ''' <summary>
-    ''' Despite its name, this handles cerrar.Click; Button5 is handled by Button5_Click_1.
-    ''' </summary>
-    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles cerrar.Click
+    Private Sub cerrar_Click(sender As Object, e As EventArgs) Handles cerrar.Click
         Try
             ' Each window call has its own empty Try, so an exception from one is discarded and
             ' does not skip the calls after it.
@@ -112,7 +109,7 @@ Public Class Form9
 
     End Sub
 
-    Private Sub Button5_Click_1(sender As Object, e As EventArgs) Handles Button5.Click
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         Titulo.Visible = True
         Linea1.Visible = True
         Linea2.Visible = True
