@@ -21,7 +21,7 @@ Partial Public Class Form2
         If PV1.Value > PC1.Value Then
             ' Multiplying (PC1 - PV1) by -1 gives PV1 - PC1, which is positive here. For example,
             ' PC1 10 and PV1 15 show "[+] 5" in green.
-            Rent1.Text = "[+] " & (PC1.Value - PV1.Value) * CDec(-1)
+            Rent1.Text = "[+] " & (PC1.Value - PV1.Value) * -1
             Rent1.ForeColor = Color.Green
         Else
             ' The ampersand binds looser than the minus sign, so the difference is computed before
@@ -33,7 +33,7 @@ Partial Public Class Form2
 
         'Producto 2
         If PV2.Value > PC2.Value Then
-            Rent2.Text = "[+] " & (PC2.Value - PV2.Value) * CDec(-1)
+            Rent2.Text = "[+] " & (PC2.Value - PV2.Value) * -1
             Rent2.ForeColor = Color.Green
         Else
             Rent2.Text = "[-] " & PC2.Value - PV2.Value
@@ -42,7 +42,7 @@ Partial Public Class Form2
 
         'Producto 3
         If PV3.Value > PC3.Value Then
-            Rent3.Text = "[+] " & (PC3.Value - PV3.Value) * CDec(-1)
+            Rent3.Text = "[+] " & (PC3.Value - PV3.Value) * -1
             Rent3.ForeColor = Color.Green
         Else
             Rent3.Text = "[-] " & PC3.Value - PV3.Value
@@ -51,7 +51,7 @@ Partial Public Class Form2
 
         'Producto 4
         If PV4.Value > PC4.Value Then
-            Rent4.Text = "[+] " & (PC4.Value - PV4.Value) * CDec(-1)
+            Rent4.Text = "[+] " & (PC4.Value - PV4.Value) * -1
             Rent4.ForeColor = Color.Green
         Else
             Rent4.Text = "[-] " & PC4.Value - PV4.Value
@@ -60,7 +60,7 @@ Partial Public Class Form2
 
         'Producto 5
         If PV5.Value > PC5.Value Then
-            Rent5.Text = "[+] " & (PC5.Value - PV5.Value) * CDec(-1)
+            Rent5.Text = "[+] " & (PC5.Value - PV5.Value) * -1
             Rent5.ForeColor = Color.Green
         Else
             Rent5.Text = "[-] " & PC5.Value - PV5.Value
@@ -68,7 +68,7 @@ Partial Public Class Form2
         End If
         'Producto 6
         If PV6.Value > PC6.Value Then
-            Rent6.Text = "[+] " & (PC6.Value - PV6.Value) * CDec(-1)
+            Rent6.Text = "[+] " & (PC6.Value - PV6.Value) * -1
             Rent6.ForeColor = Color.Green
         Else
             Rent6.Text = "[-] " & PC6.Value - PV6.Value
@@ -76,7 +76,7 @@ Partial Public Class Form2
         End If
         'Producto 7
         If PV7.Value > PC7.Value Then
-            Rent7.Text = "[+] " & (PC7.Value - PV7.Value) * CDec(-1)
+            Rent7.Text = "[+] " & (PC7.Value - PV7.Value) * -1
             Rent7.ForeColor = Color.Green
         Else
             Rent7.Text = "[-] " & PC7.Value - PV7.Value
@@ -84,7 +84,7 @@ Partial Public Class Form2
         End If
         'Producto 8
         If PV8.Value > PC8.Value Then
-            Rent8.Text = "[+] " & (PC8.Value - PV8.Value) * CDec(-1)
+            Rent8.Text = "[+] " & (PC8.Value - PV8.Value) * -1
             Rent8.ForeColor = Color.Green
         Else
             Rent8.Text = "[-] " & PC8.Value - PV8.Value
@@ -92,7 +92,7 @@ Partial Public Class Form2
         End If
         'Producto 9
         If PV9.Value > PC9.Value Then
-            Rent9.Text = "[+] " & (PC9.Value - PV9.Value) * CDec(-1)
+            Rent9.Text = "[+] " & (PC9.Value - PV9.Value) * -1
             Rent9.ForeColor = Color.Green
         Else
             Rent9.Text = "[-] " & PC9.Value - PV9.Value
@@ -100,7 +100,7 @@ Partial Public Class Form2
         End If
         'Producto 10
         If PV10.Value > PC10.Value Then
-            Rent10.Text = "[+] " & (PC10.Value - PV10.Value) * CDec(-1)
+            Rent10.Text = "[+] " & (PC10.Value - PV10.Value) * -1
             Rent10.ForeColor = Color.Green
         Else
             Rent10.Text = "[-] " & PC10.Value - PV10.Value
@@ -108,7 +108,7 @@ Partial Public Class Form2
         End If
         'Producto 11
         If PV11.Value > PC11.Value Then
-            Rent11.Text = "[+] " & (PC11.Value - PV11.Value) * CDec(-1)
+            Rent11.Text = "[+] " & (PC11.Value - PV11.Value) * -1
             Rent11.ForeColor = Color.Green
         Else
             Rent11.Text = "[-] " & PC11.Value - PV11.Value
@@ -116,7 +116,7 @@ Partial Public Class Form2
         End If
         'Producto 12
         If PV12.Value > PC12.Value Then
-            Rent12.Text = "[+] " & (PC12.Value - PV12.Value) * CDec(-1)
+            Rent12.Text = "[+] " & (PC12.Value - PV12.Value) * -1
             Rent12.ForeColor = Color.Green
         Else
             Rent12.Text = "[-] " & PC12.Value - PV12.Value
@@ -124,7 +124,7 @@ Partial Public Class Form2
         End If
         'Producto 13
         If PV13.Value > PC13.Value Then
-            Rent13.Text = "[+] " & (PC13.Value - PV13.Value) * CDec(-1)
+            Rent13.Text = "[+] " & (PC13.Value - PV13.Value) * -1
             Rent13.ForeColor = Color.Green
         Else
             Rent13.Text = "[-] " & PC13.Value - PV13.Value
@@ -132,7 +132,7 @@ Partial Public Class Form2
         End If
         'Producto 14
         If PV14.Value > PC14.Value Then
-            Rent14.Text = "[+] " & (PC14.Value - PV14.Value) * CDec(-1)
+            Rent14.Text = "[+] " & (PC14.Value - PV14.Value) * -1
             Rent14.ForeColor = Color.Green
         Else
             Rent14.Text = "[-] " & PC14.Value - PV14.Value
@@ -140,7 +140,7 @@ Partial Public Class Form2
         End If
         'Producto 15
         If PV15.Value > PC15.Value Then
-            Rent15.Text = "[+] " & (PC15.Value - PV15.Value) * CDec(-1)
+            Rent15.Text = "[+] " & (PC15.Value - PV15.Value) * -1
             Rent15.ForeColor = Color.Green
         Else
             Rent15.Text = "[-] " & PC15.Value - PV15.Value
@@ -148,7 +148,7 @@ Partial Public Class Form2
         End If
         'Producto 16
         If PV16.Value > PC16.Value Then
-            Rent16.Text = "[+] " & (PC16.Value - PV16.Value) * CDec(-1)
+            Rent16.Text = "[+] " & (PC16.Value - PV16.Value) * -1
             Rent16.ForeColor = Color.Green
         Else
             Rent16.Text = "[-] " & PC16.Value - PV16.Value
@@ -156,7 +156,7 @@ Partial Public Class Form2
         End If
         'Producto 17
         If PV17.Value > PC17.Value Then
-            Rent17.Text = "[+] " & (PC17.Value - PV17.Value) * CDec(-1)
+            Rent17.Text = "[+] " & (PC17.Value - PV17.Value) * -1
             Rent17.ForeColor = Color.Green
         Else
             Rent17.Text = "[-] " & PC17.Value - PV17.Value
@@ -164,7 +164,7 @@ Partial Public Class Form2
         End If
         'Producto 18
         If PV18.Value > PC18.Value Then
-            Rent18.Text = "[+] " & (PC18.Value - PV18.Value) * CDec(-1)
+            Rent18.Text = "[+] " & (PC18.Value - PV18.Value) * -1
             Rent18.ForeColor = Color.Green
         Else
             Rent18.Text = "[-] " & PC18.Value - PV18.Value
@@ -172,7 +172,7 @@ Partial Public Class Form2
         End If
         'Producto 19
         If PV19.Value > PC19.Value Then
-            Rent19.Text = "[+] " & (PC19.Value - PV19.Value) * CDec(-1)
+            Rent19.Text = "[+] " & (PC19.Value - PV19.Value) * -1
             Rent19.ForeColor = Color.Green
         Else
             Rent19.Text = "[-] " & PC19.Value - PV19.Value

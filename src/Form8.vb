@@ -13,7 +13,7 @@ Public Class Form8
     ''' Yes starts offline through Form1.Inicializar. No ends the application.
     ''' </summary>
     Function SinInternet()
-        Dim result As Object = MsgBox("No se ha podido establecer conexión al servidor de actualizaciones." & vbCr & "Esto puede deberse a que el acceso a Internet del LanterioCalculator NEO ha sido limitado por un cortafuegos (Firewall) o que no tienes acceso a Internet." & vbCrLf & "      " & vbCr & "¿Quieres iniciar el LanterioCalculator NEO en modo sin conexión?", MsgBoxStyle.YesNo, "No se pudo conectar al servidor.")
+        Dim result As MsgBoxResult = MsgBox("No se ha podido establecer conexión al servidor de actualizaciones." & vbCr & "Esto puede deberse a que el acceso a Internet del LanterioCalculator NEO ha sido limitado por un cortafuegos (Firewall) o que no tienes acceso a Internet." & vbCrLf & "      " & vbCr & "¿Quieres iniciar el LanterioCalculator NEO en modo sin conexión?", MsgBoxStyle.YesNo, "No se pudo conectar al servidor.")
         If result = MsgBoxResult.Yes Then
             Form1.Inicializar()
             Me.Close()
@@ -73,14 +73,14 @@ Public Class Form8
                 ' CurrentVersion folder is deleted first.
                 ZipFile.ExtractToDirectory(CurDir() & "\lastversion.ver", CurDir() & "\CurrentVersion\")
                 ' The archive must contain a top-level BC_NEO-main folder holding online_version.
-                VersionOnline = System.IO.File.ReadAllText((CurDir() & "\CurrentVersion\BC_NEO-main\online_version"))
+                VersionOnline = System.IO.File.ReadAllText(CurDir() & "\CurrentVersion\BC_NEO-main\online_version")
                 Await Task.Delay(300)
 
 
                 Me.msgupdate.Text = "Versión Actual: " & VersionActual & vbCr & "Última versión: " & "[Conectando...]"
                 Await Task.Delay(300)
 
-                Me.msgupdate.Text = "Versión Actual: " & VersionActual & vbCr & "Última versión: " & System.IO.File.ReadAllText((CurDir() & "\CurrentVersion\BC_NEO-main\online_version"))
+                Me.msgupdate.Text = "Versión Actual: " & VersionActual & vbCr & "Última versión: " & System.IO.File.ReadAllText(CurDir() & "\CurrentVersion\BC_NEO-main\online_version")
                 Await Task.Delay(500)
 
                 ' Each cleanup has its own Try, so a failed delete is not reported as a connection
