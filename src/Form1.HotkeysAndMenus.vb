@@ -23,12 +23,10 @@ Partial Class Form1
 
         If m.Msg = WM_HOTKEY Then
 
-            Dim key As IntPtr = m.WParam
-
             ' Ids 1 to 9 and 0 each copy one line of Textos.txt. The line index is the id plus 2,
             ' counted from zero, with 0 taking index 12. For example, id 1 reads index 3 (the
             ' fourth line) and id 9 reads index 11. The first three lines are never read here.
-            Select Case key.ToString
+            Select Case m.WParam.ToString
 
                 ' These shortcuts only act while mensaje is False. Every branch sets it to True
                 ' before working and back to False once the copy is done or skipped.

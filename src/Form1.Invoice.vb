@@ -437,7 +437,6 @@ Partial Public Class Form1
             pagar.Text = "$" & preciof
             Panel.Visible = True
 
-            Dim enviar As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
             ' Background mode returns at once, so the clipboard copy does not wait for the sound
             ' to finish.
             My.Computer.Audio.Play(My.Resources.Cash1, AudioPlayMode.Background) 'reproduce un audio 
